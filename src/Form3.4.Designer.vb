@@ -1,0 +1,52 @@
+Partial Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox118 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox119 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox120 As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents TextBox121 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox122 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox123 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox124 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox125 As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents TextBox126 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents TextBox131 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox133 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox134 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox135 As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TextBox136 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox137 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox138 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox139 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox140 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents TextBox141 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox142 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox143 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox144 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox145 As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TextBox146 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox147 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox148 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox149 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox150 As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents TextBox151 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox152 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox153 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox154 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox155 As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents TextBox156 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox157 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox158 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox159 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox160 As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents TextBox161 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox162 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox163 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox164 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox165 As System.Windows.Forms.TextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents TextBox166 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox167 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox168 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox169 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox170 As System.Windows.Forms.TextBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents TextBox171 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox172 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox173 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox174 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox175 As System.Windows.Forms.TextBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents TextBox176 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox177 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox178 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox179 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox180 As System.Windows.Forms.TextBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents TextBox181 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox182 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox183 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox184 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox185 As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents TextBox186 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox187 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox188 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox189 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox190 As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents TextBox191 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox192 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox193 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox194 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox195 As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents TextBox196 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox197 As System.Windows.Forms.TextBox
+End Class
