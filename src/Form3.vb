@@ -27,7 +27,7 @@ Partial Public Class Form3
     Friend WithEvents TextBox256 As System.Windows.Forms.TextBox
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Top = Form1.Top - 90
         Me.Left = Form1.Left + 100
     End Sub

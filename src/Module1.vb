@@ -3,10 +3,9 @@ Imports System.Math
 Module Module1
 
     ''' <summary>
-    ''' Must hold pi before solveit or tendon runs; bar angles and the buckling limit use it, and no
-    ''' line in this module assigns it.
+    ''' Pi, which bar angles and the buckling limit use.
     ''' </summary>
-    Public PI As Double
+    Public PI As Double = Math.PI
     ''' <summary>
     ''' Arrays are used from index 1 and index 0 is never touched. Per-bar arrays run to bar 60, and
     ''' per-DOF arrays (f, force, mfixed, ind) run to DOF 60.
