@@ -1839,8 +1839,9 @@ Public Class Form1
         For i = 1 To node
             Form2.TextBox1.AppendText(vbCrLf + " Node# " & i & ": " & ccsng(f(2 * i - 1) / ee) & ", " & ccsng(f(2 * i) / ee))
         Next i
+        Form2.TextBox1.AppendText(vbCrLf + vbCrLf)
         tposstress = Form2.TextBox1.TextLength
-        Form2.TextBox1.AppendText(vbCrLf + vbCrLf + "Axial forces [Stresses]:")
+        Form2.TextBox1.AppendText("Axial forces [Stresses]:")
         For i = 1 To nel
             x1(1) = x(1, nbar(1, i))
             x1(2) = x(2, nbar(1, i))
@@ -1858,8 +1859,9 @@ Public Class Form1
                 fr(i) = fr(i) + sr(i, j) * f(j)
             Next j
         Next i
+        Form2.TextBox1.AppendText(vbCrLf + vbCrLf)
         tposforce = Form2.TextBox1.TextLength
-        Form2.TextBox1.AppendText(vbCrLf + vbCrLf + "Applied (reaction) forces (x, z):")
+        Form2.TextBox1.AppendText("Applied (reaction) forces (x, z):")
         For i = 1 To node
             Form2.TextBox1.AppendText(vbCrLf + " Node# " & i & ": " & ccsng(fr(2 * i - 1)) & ", " & ccsng(fr(2 * i)))
         Next i

@@ -32,6 +32,15 @@ Partial Public Class Form3
         Me.Left = Form1.Left + 100
     End Sub
     ''' <summary>
+    ''' A new Form3 would copy its designer texts into the arrays, so closing only hides this one.
+    ''' </summary>
+    Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
+    End Sub
+    ''' <summary>
     ''' Resets the box to s when n exceeds node, the highest node number. Setting t.Text raises that
     ''' box's TextChanged again, so the handler stores Val(s) in place of the bad value. Only values
     ''' above node are flagged.
