@@ -1,22 +1,24 @@
 Public Class StartTests
+    ''' <summary>
+    ''' Runs the program as its Main does. While it runs, Form1 shows the model that zapvariables
+    ''' sets up, in Form1 and in Form3; closing Form1 ends the run, even with Form3 open.
+    ''' </summary>
     <Fact>
-    Public Sub StartMakesForm1TheMainFormAndLoadsTheDefaultModel()
+    Public Sub StartShowsForm1WithTheDefaultModelAndClosingItEnds()
         Gui.Run(Sub()
+                    Dim seen As String = Nothing
+                    Dim tick As New System.Windows.Forms.Timer With {.Interval = 200}
+                    AddHandler tick.Tick, Sub()
+                                              tick.Stop()
+                                              seen = String.Join(" ", F1.Visible, ee, F1.TextBox1.Text, F1.TextBox9.Text, node, F3.TextBox5.Text, F3.TextBox4.Text, F3.TextBox10.Text)
+                                              F1.Button1.PerformClick()
+                                              F1.Close()
+                                          End Sub
                     Truss_P.My.MyProject.Forms.Form1 = Nothing
-                    Dim app = Truss_P.My.MyProject.Application
-                    Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
-                    GetType(WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
-                    Dim main = CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", flags).GetValue(app), Form)
-                    Assert.Same(F1, main)
                     ee = 1
-                    main.Show()
-                    Assert.Equal(2000.0, ee)
-                    Assert.Equal("2000", F1.TextBox1.Text)
-                    Assert.Equal("-10", F1.TextBox9.Text)
-                    Assert.Equal(1, node)
-                    Assert.Equal("1", F3.TextBox5.Text)
-                    Assert.Equal("1", F3.TextBox4.Text)
-                    Assert.Equal("-1", F3.TextBox10.Text)
+                    tick.Start()
+                    Truss_P.My.MyProject.Application.Run(New String() {})
+                    Assert.Equal("True 2000 2000 -10 1 1 1 -1", seen)
                 End Sub)
     End Sub
 End Class
