@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Runs test code on one thread, because the program's default forms (My.Forms) belong to the
 ''' thread that first uses them. A timer on that thread closes every message box that opens
-''' and keeps its caption in Captions, so no test waits for a click.
+''' and keeps its caption in Captions, so no test waits for a click; a test that still does not
+''' return fails after two minutes.
 ''' </summary>
 Friend Module Gui
     Private ReadOnly work As New BlockingCollection(Of Action)
@@ -42,7 +43,7 @@ Friend Module Gui
                          End Try
                          done.Set()
                      End Sub)
-            done.Wait()
+            If Not done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The program did not return to the test.")
         End Using
         If failure IsNot Nothing Then failure.Throw()
     End Sub
