@@ -897,7 +897,7 @@ Module Module1
     End Sub
     ''' <summary>
     ''' Copies bars 1 to 51 into Form3. Bar n uses TextBox 5n-4 to 5n for SecI, Area, Re, nbar(2, n)
-    ''' and nbar(1, n).
+    ''' and nbar(1, n). TextBox256 takes the bar count nel.
     ''' </summary>
     Public Sub setf3variables()
         Form3.TextBox1.Text = SecI(1)
@@ -1155,6 +1155,7 @@ Module Module1
         Form3.TextBox253.Text = Re(51)
         Form3.TextBox254.Text = nbar(2, 51)
         Form3.TextBox255.Text = nbar(1, 51)
+        Form3.TextBox256.Text = nel
     End Sub
 
 End Module
