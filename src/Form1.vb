@@ -1827,6 +1827,8 @@ Public Class Form1
     ''' <summary>
     ''' Analysis: solveit leaves ee times the displacements in f, so f / ee is printed and drawn,
     ''' while tendon and fr take f as it is (the bar stiffness in s and sr lacks the factor ee).
+    ''' An element without its end node or an unstable structure (ind(1) = 0) ends the analysis at
+    ''' solveit's message.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim i, j As Integer
@@ -1834,6 +1836,7 @@ Public Class Form1
         Dpreview = False
         Form2.Close()
         solveit()
+        If ind(1) = 0 Then Exit Sub
         tposdisp = Form2.TextBox1.TextLength
         Form2.TextBox1.AppendText("Displacements (x, z):")
         For i = 1 To node

@@ -167,8 +167,8 @@ Public Class Form2
                 End If
             Next i
             ' Scales the largest |f/ee| to MagF pixels. For example, 0.002 with MagF=10 gives
-            ' mag2=5000.
-            mag2 = MagF / mag1
+            ' mag2=5000. When no node moves, mag2 stays 0.
+            If mag1 > 0 Then mag2 = MagF / mag1
             ' The scale comes from force(), but the arrows drawn below use fr().
             magF2 = 40 / maxF 'display length of reaction force is 40 dots in case of 100% applied force
         End If
@@ -180,8 +180,8 @@ Public Class Form2
                 e.Graphics.DrawString("No element is specified, yet!!!", aFont, Brushes.Black, 100, 100)
             End If
         Else
-            ' mag2*mag1 equals MagF, so the title shows the spinner value.
-            e.Graphics.DrawString("Displacements (" & CType(mag2 * mag1, Integer) & "-times exaggerated) and Applied (reaction) forces:", aFont, Brushes.Black, 0, 0)
+            ' The title shows the spinner value.
+            e.Graphics.DrawString("Displacements (" & CType(MagF, Integer) & "-times exaggerated) and Applied (reaction) forces:", aFont, Brushes.Black, 0, 0)
         End If
         For kk = 1 To nel 'Displaying initial members
             e.Graphics.DrawLine(Pens.Black, xc(x(1, nbar(1, kk))), zc(x(2, nbar(1, kk))), xc(x(1, nbar(2, kk))), zc(x(2, nbar(2, kk))))
@@ -292,7 +292,8 @@ Public Class Form2
             End If
         Next kk
         ' For example, a maximum of 35 gives mag2=2, so a value of -10 is drawn 20 pixels upward.
-        mag2 = 70 / mag1 'display length of maximum stress is set to 70 dots
+        ' When every value is 0, mag2 stays 0.
+        If mag1 > 0 Then mag2 = 70 / mag1 'display length of maximum stress is set to 70 dots
         'Displaying initial shape
         g.Graphics.Clear(Color.LightBlue)
         g.Graphics.DrawString(title, aFont, Brushes.Black, 0, 0)

@@ -48,7 +48,9 @@ Module Module1
     Public LastFile As String
     ''' <summary>
     ''' Assembles the stiffness of nel bars over node nodes, applies supports and loads, and solves
-    ''' in place; on return f holds the displacement of each DOF in 2n-1 / 2n order. node must not
+    ''' in place; on return f holds the displacement of each DOF in 2n-1 / 2n order. It sets
+    ''' ind(1) = 0 when an element lacks its end node or Ludcmp finds the structure unstable, and
+    ''' then f holds no displacements. node must not
     ''' exceed 30, since nn = 2 * node indexes s(60, 60).
     ''' </summary>
     Public Sub solveit()
@@ -73,6 +75,13 @@ Module Module1
         ss = nel
         For ii = 1 To ss
             Dim isgn, jsgn As Integer
+            ' An element whose end node is not given yet (0) has no DOFs to add into, so the
+            ' analysis stops here as it does for an unstable structure.
+            If nbar(2, ii) < 1 Then
+                MsgBox("No end node for element #" & ii & "!", vbCritical, "Error of specification of node")
+                ind(1) = 0
+                Exit Sub
+            End If
             x1(1) = x(1, nbar(1, ii))
             x1(2) = x(2, nbar(1, ii))
             x2(1) = x(1, nbar(2, ii))
@@ -126,16 +135,19 @@ Module Module1
         Ludcmp(s, f, ind, nn)
         Dim i7 As Integer
         i7 = nn
-        ' Clears the row scales Ludcmp left in f before the loads are written.
+        ' Clears the row scales Ludcmp left in f before the loads are written. After a stopped
+        ' decomposition there are no factors to solve with, and f stays 0.
         For i = 1 To i7
             f(i) = 0
         Next
+        If ind(1) = 0 Then Exit Sub
         Dim i8 As Integer
         i8 = nn
         For i = 1 To i8
             ' The row and column of a fixed DOF hold only the unit diagonal and so sum to exactly
-            ' 2; a load found there is reported and dropped. DOFs with zero force stay 0 from the
-            ' loop above.
+            ' 2; a load found there is reported and dropped. A free DOF can sum to 2 as well (a
+            ' lone bar of factor 1 to a support), so the DOF must be marked in mfixed too. DOFs with
+            ' zero force stay 0 from the loop above.
             If force(i) <> 0 Then
                 a = 0
                 Dim i9 As Integer
@@ -143,7 +155,7 @@ Module Module1
                 For j = 1 To i9
                     a = a + s(i, j) + s(j, i)
                 Next j
-                If a = 2 Then
+                If a = 2 And mfixed(i) <> 0 Then
                     MsgBox("Load specified at the fixed node!", vbCritical, "Error at Loading Specification!")
                     f(i) = 0
                 Else
@@ -220,8 +232,9 @@ Module Module1
         Dim i, j, k As Integer, imax As Integer
         Dim biggy, sum, dum As Double
 
-        ' A row whose largest entry is at most 1e-20 stops the decomposition before a is changed.
-        ' One case is both DOFs of a node that has no bar and no support.
+        ' A row whose largest entry is at most 1e-20 stops the decomposition before a is changed,
+        ' and ind(1) = 0 tells solveit so. One case is both DOFs of a node that has no bar and no
+        ' support.
         For i = 1 To n  ' loop 20
 
             biggy = 0
@@ -234,6 +247,7 @@ Module Module1
             Next j ' end of look over cols
             If (biggy <= 10 ^ -20) Then
                 MsgBox("Structure is UNSTABLE!", vbCritical, "Error at LU Decomposition!")
+                ind(1) = 0
                 Exit Sub
             End If
             w(i) = 1 / biggy

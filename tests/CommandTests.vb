@@ -32,6 +32,21 @@ Public Class CommandTests
     End Sub
 
     <Fact>
+    Public Sub UnloadedTriangleDrawsItsResultsWithoutError()
+        Gui.Run(Sub()
+                    NewModel()
+                    TypeTriangle()
+                    F1.TextBox10.Text = "0"
+                    F1.Button3.PerformClick()
+                    Assert.Empty(Gui.Captions)
+                    Assert.Equal({0.0, 0.0, 0.0}, Tension.Skip(1).Take(3))
+                    Assert.False(HasBlue(F2.PictureBox1))
+                    Assert.False(HasBlue(F2.PictureBox2))
+                    Assert.True(LabelUnderBase(F2.PictureBox2))
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SlenderBarInCompressionBuckles()
         Gui.Run(Sub()
                     NewModel()
@@ -55,6 +70,27 @@ Public Class CommandTests
                     Assert.Equal({"Error at Loading Specification!"}, Gui.Captions)
                     Assert.Equal(-5.0, fr(2), 6)
                     Assert.Equal(-25 / 3, Tension(1), 6)
+                    ' A load at the free end of one bar of factor 1 hanging from a support is kept.
+                    NewModel()
+                    TypeNode(1, "0", "0", "0", "0", True, True)
+                    TypeNode(2, "0", "5", "0", "10", True, False)
+                    F1.Button1.PerformClick()
+                    TypeElement(1, 1, 2)
+                    F1.Button3.PerformClick()
+                    Assert.Empty(Gui.Captions)
+                    Assert.Equal(10.0, Tension(1), 6)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ElementWithoutEndNodeStopsTheAnalysis()
+        Gui.Run(Sub()
+                    NewModel()
+                    TypeTriangle()
+                    Box(F3, 20).Text = "2"
+                    F1.Button3.PerformClick()
+                    Assert.Equal({"Error of specification of node"}, Gui.Captions)
+                    Assert.False(F2.Visible)
                 End Sub)
     End Sub
 
@@ -105,5 +141,18 @@ Public Class CommandTests
             Next
         End Using
         Return False
+    End Function
+
+    ''' <summary>
+    ''' Renders the picture; True when black is drawn below its lowest row that is black over half
+    ''' its width (the triangle's base), where the base bar's label sits when its force is 0.
+    ''' </summary>
+    Private Function LabelUnderBase(picture As PictureBox) As Boolean
+        Using bmp As New Bitmap(picture.Width, picture.Height)
+            picture.DrawToBitmap(bmp, New Rectangle(0, 0, bmp.Width, bmp.Height))
+            Dim blackIn = Function(j As Integer) Enumerable.Range(0, bmp.Width).Count(Function(i) bmp.GetPixel(i, j).ToArgb() = Color.Black.ToArgb())
+            Dim base = Enumerable.Range(0, bmp.Height).Last(Function(j) blackIn(j) > bmp.Width \ 2)
+            Return Enumerable.Range(base + 2, bmp.Height - base - 2).Any(Function(j) blackIn(j) > 0)
+        End Using
     End Function
 End Class
