@@ -255,7 +255,7 @@ Public Class Form2
     '-------------------------------
     Private Sub internalf(ByVal tt() As Double, ByVal title As String, ByVal g As System.Windows.Forms.PaintEventArgs)
         Dim kk As Integer
-        Dim mag1, mag2, maxF, ww, hh As Double
+        Dim mag1, mag2, ww, hh As Double
         Dim f As Single
         Dim ff As Single
         xmin = 100000

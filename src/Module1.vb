@@ -60,20 +60,14 @@ Module Module1
         Dim xx(2), yy(2) As Double
         Dim sl(4, 4) As Double
         nn = 2 * node
-        Dim rr As Integer
-        rr = nn
         ' Both matrices must be cleared first, because assembly below only adds into s.
-        For i = 1 To rr
-            Dim rrr As Integer
-            rrr = nn
-            For j = 1 To rrr
+        For i = 1 To nn
+            For j = 1 To nn
                 s(i, j) = 0
                 sr(i, j) = 0
             Next
         Next
-        Dim ss As Integer
-        ss = nel
-        For ii = 1 To ss
+        For ii = 1 To nel
             Dim isgn, jsgn As Integer
             ' An element whose end node is not given yet (0) has no DOFs to add into, so the
             ' analysis stops here as it does for an unstable structure.
@@ -103,27 +97,19 @@ Module Module1
                 Next jsgn
             Next isgn
         Next ii
-        Dim i4 As Integer
-        i4 = nn
         ' The unconstrained matrix is saved here, before the supports overwrite s.
-        For i = 1 To i4
-            Dim i5 As Integer
-            i5 = nn
-            For j = 1 To i5
+        For i = 1 To nn
+            For j = 1 To nn
                 sr(i, j) = s(i, j)
             Next
         Next
-        Dim i6 As Integer
-        i6 = nn
-        For i = 1 To i6
+        For i = 1 To nn
             ' A fixed DOF gets a zero row and column with 1 on the diagonal, so its equation reads
             ' u = f(i), and f(i) stays 0 below. Clearing the column as well keeps s symmetric and
             ' removes that DOF from the other equations, which is exact because its displacement
             ' is zero.
             If mfixed(i) <> 0 Then
-                Dim jj3 As Integer
-                jj3 = nn
-                For j = 1 To jj3
+                For j = 1 To nn
                     s(i, j) = 0
                     s(j, i) = 0
                 Next j
@@ -133,26 +119,20 @@ Module Module1
         ' f is lent to Ludcmp as scratch for its row scales. ind is an array, so the pivot order
         ' written into it reaches Lubksb even though that parameter is ByVal.
         Ludcmp(s, f, ind, nn)
-        Dim i7 As Integer
-        i7 = nn
         ' Clears the row scales Ludcmp left in f before the loads are written. After a stopped
         ' decomposition there are no factors to solve with, and f stays 0.
-        For i = 1 To i7
+        For i = 1 To nn
             f(i) = 0
         Next
         If ind(1) = 0 Then Exit Sub
-        Dim i8 As Integer
-        i8 = nn
-        For i = 1 To i8
+        For i = 1 To nn
             ' The row and column of a fixed DOF hold only the unit diagonal and so sum to exactly
             ' 2; a load found there is reported and dropped. A free DOF can sum to 2 as well (a
             ' lone bar of factor 1 to a support), so the DOF must be marked in mfixed too. DOFs with
             ' zero force stay 0 from the loop above.
             If force(i) <> 0 Then
                 a = 0
-                Dim i9 As Integer
-                i9 = nn
-                For j = 1 To i9
+                For j = 1 To nn
                     a = a + s(i, j) + s(j, i)
                 Next j
                 If a = 2 And mfixed(i) <> 0 Then
@@ -190,9 +170,7 @@ Module Module1
             ' ii marks the first nonzero entry of b; entries before it are zero, so their terms
             ' are skipped. L has a unit diagonal, so no division is needed in this pass.
             If (ii <> 0) Then
-                Dim i11 As Integer
-                i11 = i - 1
-                For j = ii To i11
+                For j = ii To i - 1
                     su = su - (a(i, j) * b(j))
                 Next j
             ElseIf (su <> 0) Then
@@ -207,9 +185,7 @@ Module Module1
             ' Back substitution with U; the last row has no terms to its right.
             su = b(i)
             If (i < n) Then
-                Dim j1 As Integer
-                j1 = i + 1
-                For j = j1 To n
+                For j = i + 1 To n
                     su = su - (a(i, j) * b(j))
                 Next j
             End If
@@ -238,9 +214,7 @@ Module Module1
         For i = 1 To n  ' loop 20
 
             biggy = 0
-            Dim j1 As Integer
-            j1 = n
-            For j = 1 To j1 ' over cols
+            For j = 1 To n ' over cols
                 If Abs(a(i, j)) > biggy Then
                     biggy = Abs(a(i, j))
                 End If
@@ -253,18 +227,14 @@ Module Module1
             w(i) = 1 / biggy
         Next i ' end of loop 20
 
-        Dim i1 As Integer
-        i1 = n
         ' For column j, the U entries above the diagonal come first, then the candidates on and
         ' below it.
-        For j = 1 To i1
+        For j = 1 To n
             If j > 1 Then
                 For i = 1 To j - 1
                     sum = a(i, j)
                     If (i > 1) Then
-                        Dim k1 As Integer
-                        k1 = i - 1
-                        For k = 1 To k1
+                        For k = 1 To i - 1
                             sum = sum - a(i, k) * a(k, j)
                         Next k
                         a(i, j) = sum
@@ -275,14 +245,10 @@ Module Module1
             ' Starting at 0 and comparing with >= below guarantees imax is set even when every
             ' candidate is 0. On ties the later row wins.
             biggy = 0
-            Dim j2 As Integer
-            j2 = n
-            For i = j To j2
+            For i = j To n
                 sum = a(i, j)
                 If (j > 1) Then
-                    Dim k1 As Integer
-                    k1 = j - 1
-                    For k = 1 To k1
+                    For k = 1 To j - 1
                         sum = sum - a(i, k) * a(k, j)
                     Next k
                     a(i, j) = sum
@@ -301,9 +267,7 @@ Module Module1
             ' The whole row moves, including L entries already stored to the left, so ind stays
             ' consistent for Lubksb. The scale moves with the row; w(j) is not read again.
             If (j <> imax) Then
-                Dim j3 As Integer
-                j3 = n
-                For k = 1 To j3
+                For k = 1 To n
                     dum = a(imax, k)
                     a(imax, k) = a(j, k)
                     a(j, k) = dum
@@ -321,9 +285,7 @@ Module Module1
 
                 ' Dividing by the pivot turns the column below the diagonal into L entries.
                 dum = 1 / a(j, j)
-                Dim i2 As Integer
-                i2 = n
-                For i = j + 1 To i2
+                For i = j + 1 To n
                     a(i, j) = a(i, j) * dum
                 Next
             End If
@@ -397,7 +359,7 @@ Module Module1
     ''' name inside this sub.
     ''' </summary>
     Public Sub tendon(ByVal x1() As Double, ByVal x2() As Double, ByVal rig As Double, ByVal al As Double, ByVal aI As Double, ByVal d1() As Double, ByVal d2() As Double, ByVal iel As Integer, ByRef ten As Double, ByRef ext As Double, ByRef buckle As Integer)
-        Dim dx, dy, the, C, S, ed, crit_bk As Double
+        Dim dx, dy, the, ed, crit_bk As Double
 
         'computation of the initial tension and axial strain on an element
 
