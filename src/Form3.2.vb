@@ -14,7 +14,7 @@ Partial Public Class Form3
         If nbar(1, 6) > 0 Then
             ' Val stops at the first character it cannot read and always uses a period as the
             ' decimal point. So "2,5" stores 2 and "1.5e-3" stores 0.0015.
-            Area(6) = CDbl(Val(TextBox27.Text))
+            Area(6) = Val(TextBox27.Text)
         Else
             TextBox27.Text = CStr(Area(6))
         End If
@@ -22,7 +22,7 @@ Partial Public Class Form3
 
     Private Sub TextBox26_TextChanged(sender As Object, e As EventArgs) Handles TextBox26.TextChanged
         If nbar(1, 6) > 0 Then
-            SecI(6) = CDbl(Val(TextBox26.Text))
+            SecI(6) = Val(TextBox26.Text)
         Else
             TextBox26.Text = CStr(SecI(6))
         End If
@@ -54,7 +54,7 @@ Partial Public Class Form3
                 ' A member in the middle of the list cannot be removed. While member 8 exists, the
                 ' stored first node of member 7 is written back and the edit is discarded.
                 If nbar(1, 8) > 0 Then
-                    TextBox35.Text = CStr(CSng(nbar(1, 7)))
+                    TextBox35.Text = CStr(nbar(1, 7))
                 Else
                     ' This removes the last member. The count drops to 6, and -1 marks member 7 as
                     ' absent, which locks its other boxes through their nbar(1, 7) > 0 guards.
@@ -93,7 +93,7 @@ Partial Public Class Form3
         If nbar(1, 7) > 0 Then
             ' Modulus, area and inertia are taken without a range check, so 0 or a negative value
             ' is stored as typed.
-            Re(7) = CDbl(Val(TextBox33.Text))
+            Re(7) = Val(TextBox33.Text)
         Else
             TextBox33.Text = CStr(Re(7))
         End If
@@ -101,7 +101,7 @@ Partial Public Class Form3
 
     Private Sub TextBox32_TextChanged(sender As Object, e As EventArgs) Handles TextBox32.TextChanged
         If nbar(1, 7) > 0 Then
-            Area(7) = CDbl(Val(TextBox32.Text))
+            Area(7) = Val(TextBox32.Text)
         Else
             TextBox32.Text = CStr(Area(7))
         End If
@@ -109,7 +109,7 @@ Partial Public Class Form3
 
     Private Sub TextBox31_TextChanged(sender As Object, e As EventArgs) Handles TextBox31.TextChanged
         If nbar(1, 7) > 0 Then
-            SecI(7) = CDbl(Val(TextBox31.Text))
+            SecI(7) = Val(TextBox31.Text)
         Else
             TextBox31.Text = CStr(SecI(7))
         End If
@@ -130,7 +130,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 9) > 0 Then
-                    TextBox40.Text = CStr(CSng(nbar(1, 8)))
+                    TextBox40.Text = CStr(nbar(1, 8))
                 Else
                     ' Removing member 8 as the last member sets the count to 7.
                     nel = 7
@@ -155,7 +155,7 @@ Partial Public Class Form3
 
     Private Sub TextBox38_TextChanged(sender As Object, e As EventArgs) Handles TextBox38.TextChanged
         If nbar(1, 8) > 0 Then
-            Re(8) = CDbl(Val(TextBox38.Text))
+            Re(8) = Val(TextBox38.Text)
         Else
             TextBox38.Text = CStr(Re(8))
         End If
@@ -163,7 +163,7 @@ Partial Public Class Form3
 
     Private Sub TextBox37_TextChanged(sender As Object, e As EventArgs) Handles TextBox37.TextChanged
         If nbar(1, 8) > 0 Then
-            Area(8) = CDbl(Val(TextBox37.Text))
+            Area(8) = Val(TextBox37.Text)
         Else
             TextBox37.Text = CStr(Area(8))
         End If
@@ -171,7 +171,7 @@ Partial Public Class Form3
 
     Private Sub TextBox36_TextChanged(sender As Object, e As EventArgs) Handles TextBox36.TextChanged
         If nbar(1, 8) > 0 Then
-            SecI(8) = CDbl(Val(TextBox36.Text))
+            SecI(8) = Val(TextBox36.Text)
         Else
             TextBox36.Text = CStr(SecI(8))
         End If
@@ -192,7 +192,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 10) > 0 Then
-                    TextBox45.Text = CStr(CSng(nbar(1, 9)))
+                    TextBox45.Text = CStr(nbar(1, 9))
                 Else
                     nel = 8
                     TextBox45.Text = "-1"
@@ -216,7 +216,7 @@ Partial Public Class Form3
 
     Private Sub TextBox43_TextChanged(sender As Object, e As EventArgs) Handles TextBox43.TextChanged
         If nbar(1, 9) > 0 Then
-            Re(9) = CDbl(Val(TextBox43.Text))
+            Re(9) = Val(TextBox43.Text)
         Else
             TextBox43.Text = CStr(Re(9))
         End If
@@ -224,7 +224,7 @@ Partial Public Class Form3
 
     Private Sub TextBox42_TextChanged(sender As Object, e As EventArgs) Handles TextBox42.TextChanged
         If nbar(1, 9) > 0 Then
-            Area(9) = CDbl(Val(TextBox42.Text))
+            Area(9) = Val(TextBox42.Text)
         Else
             TextBox42.Text = CStr(Area(9))
         End If
@@ -232,7 +232,7 @@ Partial Public Class Form3
 
     Private Sub TextBox41_TextChanged(sender As Object, e As EventArgs) Handles TextBox41.TextChanged
         If nbar(1, 9) > 0 Then
-            SecI(9) = CDbl(Val(TextBox41.Text))
+            SecI(9) = Val(TextBox41.Text)
         Else
             TextBox41.Text = CStr(SecI(9))
         End If
@@ -252,7 +252,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 11) > 0 Then
-                    TextBox50.Text = CStr(CSng(nbar(1, 10)))
+                    TextBox50.Text = CStr(nbar(1, 10))
                 Else
                     nel = 9
                     TextBox50.Text = "-1"
@@ -276,7 +276,7 @@ Partial Public Class Form3
 
     Private Sub TextBox48_TextChanged(sender As Object, e As EventArgs) Handles TextBox48.TextChanged
         If nbar(1, 10) > 0 Then
-            Re(10) = CDbl(Val(TextBox48.Text))
+            Re(10) = Val(TextBox48.Text)
         Else
             ' Str, unlike the CStr used in the other boxes, puts a leading space before a
             ' non-negative number, for example " 200000". Val skips that space when the text is
@@ -287,7 +287,7 @@ Partial Public Class Form3
 
     Private Sub TextBox47_TextChanged(sender As Object, e As EventArgs) Handles TextBox47.TextChanged
         If nbar(1, 10) > 0 Then
-            Area(10) = CDbl(Val(TextBox47.Text))
+            Area(10) = Val(TextBox47.Text)
         Else
             TextBox47.Text = CStr(Area(10))
         End If
@@ -295,7 +295,7 @@ Partial Public Class Form3
 
     Private Sub TextBox46_TextChanged(sender As Object, e As EventArgs) Handles TextBox46.TextChanged
         If nbar(1, 10) > 0 Then
-            SecI(10) = CDbl(Val(TextBox46.Text))
+            SecI(10) = Val(TextBox46.Text)
         Else
             TextBox46.Text = CStr(SecI(10))
         End If
@@ -315,7 +315,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 12) > 0 Then
-                    TextBox55.Text = CStr(CSng(nbar(1, 11)))
+                    TextBox55.Text = CStr(nbar(1, 11))
                 Else
                     nel = 10
                     TextBox55.Text = "-1"
@@ -339,7 +339,7 @@ Partial Public Class Form3
 
     Private Sub TextBox53_TextChanged(sender As Object, e As EventArgs) Handles TextBox53.TextChanged
         If nbar(1, 11) > 0 Then
-            Re(11) = CDbl(Val(TextBox53.Text))
+            Re(11) = Val(TextBox53.Text)
         Else
             TextBox53.Text = CStr(Re(11))
         End If
@@ -347,7 +347,7 @@ Partial Public Class Form3
 
     Private Sub TextBox52_TextChanged(sender As Object, e As EventArgs) Handles TextBox52.TextChanged
         If nbar(1, 11) > 0 Then
-            Area(11) = CDbl(Val(TextBox52.Text))
+            Area(11) = Val(TextBox52.Text)
         Else
             TextBox52.Text = CStr(Area(11))
         End If
@@ -355,7 +355,7 @@ Partial Public Class Form3
 
     Private Sub TextBox51_TextChanged(sender As Object, e As EventArgs) Handles TextBox51.TextChanged
         If nbar(1, 11) > 0 Then
-            SecI(11) = CDbl(Val(TextBox51.Text))
+            SecI(11) = Val(TextBox51.Text)
         Else
             TextBox51.Text = CStr(SecI(11))
         End If
@@ -375,7 +375,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 13) > 0 Then
-                    TextBox60.Text = CStr(CSng(nbar(1, 12)))
+                    TextBox60.Text = CStr(nbar(1, 12))
                 Else
                     nel = 11
                     TextBox60.Text = "-1"
@@ -399,7 +399,7 @@ Partial Public Class Form3
 
     Private Sub TextBox58_TextChanged(sender As Object, e As EventArgs) Handles TextBox58.TextChanged
         If nbar(1, 12) > 0 Then
-            Re(12) = CDbl(Val(TextBox58.Text))
+            Re(12) = Val(TextBox58.Text)
         Else
             TextBox58.Text = CStr(Re(12))
         End If
@@ -407,7 +407,7 @@ Partial Public Class Form3
 
     Private Sub TextBox57_TextChanged(sender As Object, e As EventArgs) Handles TextBox57.TextChanged
         If nbar(1, 12) > 0 Then
-            Area(12) = CDbl(Val(TextBox57.Text))
+            Area(12) = Val(TextBox57.Text)
         Else
             TextBox57.Text = CStr(Area(12))
         End If
@@ -415,7 +415,7 @@ Partial Public Class Form3
 
     Private Sub TextBox56_TextChanged(sender As Object, e As EventArgs) Handles TextBox56.TextChanged
         If nbar(1, 12) > 0 Then
-            SecI(12) = CDbl(Val(TextBox56.Text))
+            SecI(12) = Val(TextBox56.Text)
         Else
             TextBox56.Text = CStr(SecI(12))
         End If
@@ -435,7 +435,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 14) > 0 Then
-                    TextBox65.Text = CStr(CSng(nbar(1, 13)))
+                    TextBox65.Text = CStr(nbar(1, 13))
                 Else
                     nel = 12
                     TextBox65.Text = "-1"
@@ -459,7 +459,7 @@ Partial Public Class Form3
 
     Private Sub TextBox63_TextChanged(sender As Object, e As EventArgs) Handles TextBox63.TextChanged
         If nbar(1, 13) > 0 Then
-            Re(13) = CDbl(Val(TextBox63.Text))
+            Re(13) = Val(TextBox63.Text)
         Else
             TextBox63.Text = CStr(Re(13))
         End If
@@ -467,7 +467,7 @@ Partial Public Class Form3
 
     Private Sub TextBox62_TextChanged(sender As Object, e As EventArgs) Handles TextBox62.TextChanged
         If nbar(1, 13) > 0 Then
-            Area(13) = CDbl(Val(TextBox62.Text))
+            Area(13) = Val(TextBox62.Text)
         Else
             TextBox62.Text = CStr(Area(13))
         End If
@@ -475,7 +475,7 @@ Partial Public Class Form3
 
     Private Sub TextBox61_TextChanged(sender As Object, e As EventArgs) Handles TextBox61.TextChanged
         If nbar(1, 13) > 0 Then
-            SecI(13) = CDbl(Val(TextBox61.Text))
+            SecI(13) = Val(TextBox61.Text)
         Else
             TextBox61.Text = CStr(SecI(13))
         End If
@@ -495,7 +495,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 15) > 0 Then
-                    TextBox70.Text = CStr(CSng(nbar(1, 14)))
+                    TextBox70.Text = CStr(nbar(1, 14))
                 Else
                     nel = 13
                     TextBox70.Text = "-1"
@@ -519,7 +519,7 @@ Partial Public Class Form3
 
     Private Sub TextBox68_TextChanged(sender As Object, e As EventArgs) Handles TextBox68.TextChanged
         If nbar(1, 14) > 0 Then
-            Re(14) = CDbl(Val(TextBox68.Text))
+            Re(14) = Val(TextBox68.Text)
         Else
             TextBox68.Text = CStr(Re(14))
         End If
@@ -527,7 +527,7 @@ Partial Public Class Form3
 
     Private Sub TextBox67_TextChanged(sender As Object, e As EventArgs) Handles TextBox67.TextChanged
         If nbar(1, 14) > 0 Then
-            Area(14) = CDbl(Val(TextBox67.Text))
+            Area(14) = Val(TextBox67.Text)
         Else
             TextBox67.Text = CStr(Area(14))
         End If
@@ -535,7 +535,7 @@ Partial Public Class Form3
 
     Private Sub TextBox66_TextChanged(sender As Object, e As EventArgs) Handles TextBox66.TextChanged
         If nbar(1, 14) > 0 Then
-            SecI(14) = CDbl(Val(TextBox66.Text))
+            SecI(14) = Val(TextBox66.Text)
         Else
             TextBox66.Text = CStr(SecI(14))
         End If
@@ -555,7 +555,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 16) > 0 Then
-                    TextBox75.Text = CStr(CSng(nbar(1, 15)))
+                    TextBox75.Text = CStr(nbar(1, 15))
                 Else
                     nel = 14
                     TextBox75.Text = "-1"
@@ -579,7 +579,7 @@ Partial Public Class Form3
 
     Private Sub TextBox73_TextChanged(sender As Object, e As EventArgs) Handles TextBox73.TextChanged
         If nbar(1, 15) > 0 Then
-            Re(15) = CDbl(Val(TextBox73.Text))
+            Re(15) = Val(TextBox73.Text)
         Else
             TextBox73.Text = CStr(Re(15))
         End If
@@ -587,7 +587,7 @@ Partial Public Class Form3
 
     Private Sub TextBox72_TextChanged(sender As Object, e As EventArgs) Handles TextBox72.TextChanged
         If nbar(1, 15) > 0 Then
-            Area(15) = CDbl(Val(TextBox72.Text))
+            Area(15) = Val(TextBox72.Text)
         Else
             TextBox72.Text = CStr(Area(15))
         End If
@@ -595,7 +595,7 @@ Partial Public Class Form3
 
     Private Sub TextBox71_TextChanged(sender As Object, e As EventArgs) Handles TextBox71.TextChanged
         If nbar(1, 15) > 0 Then
-            SecI(15) = CDbl(Val(TextBox71.Text))
+            SecI(15) = Val(TextBox71.Text)
         Else
             TextBox71.Text = CStr(SecI(15))
         End If
@@ -616,7 +616,7 @@ Partial Public Class Form3
                 TextBox256.Text = CStr(nel)
             Else
                 If nbar(1, 17) > 0 Then
-                    TextBox80.Text = CStr(CSng(nbar(1, 16)))
+                    TextBox80.Text = CStr(nbar(1, 16))
                 Else
                     ' Removing member 16 sets the count to 15, provided member 17 is not set.
                     nel = 15
@@ -641,7 +641,7 @@ Partial Public Class Form3
 
     Private Sub TextBox78_TextChanged(sender As Object, e As EventArgs) Handles TextBox78.TextChanged
         If nbar(1, 16) > 0 Then
-            Re(16) = CDbl(Val(TextBox78.Text))
+            Re(16) = Val(TextBox78.Text)
         Else
             TextBox78.Text = CStr(Re(16))
         End If
@@ -649,7 +649,7 @@ Partial Public Class Form3
 
     Private Sub TextBox77_TextChanged(sender As Object, e As EventArgs) Handles TextBox77.TextChanged
         If nbar(1, 16) > 0 Then
-            Area(16) = CDbl(Val(TextBox77.Text))
+            Area(16) = Val(TextBox77.Text)
         Else
             TextBox77.Text = CStr(Area(16))
         End If
@@ -659,7 +659,7 @@ Partial Public Class Form3
         ' As for every property box, the value is kept only while the first node of the member is
         ' positive.
         If nbar(1, 16) > 0 Then
-            SecI(16) = CDbl(Val(TextBox76.Text))
+            SecI(16) = Val(TextBox76.Text)
         Else
             TextBox76.Text = CStr(SecI(16))
         End If

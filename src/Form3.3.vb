@@ -29,7 +29,7 @@ Partial Public Class Form3
                 If nbar(1, 18) > 0 Then
                     ' Setting Text raises this handler again. The restored positive value takes
                     ' the first branch, so it stores the same node and repeats the node warning.
-                    TextBox85.Text = CSng(nbar(1, 17))
+                    TextBox85.Text = nbar(1, 17)
                 Else
                     ' Clearing the last member drops the count to 16 and marks the member with -1,
                     ' which the guards of the following fields test against.
@@ -106,7 +106,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 19) > 0 Then
-                    TextBox90.Text = CSng(nbar(1, 18))
+                    TextBox90.Text = nbar(1, 18)
                 Else
                     nel = 17
                     TextBox90.Text = "-1"
@@ -169,7 +169,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 20) > 0 Then
-                    TextBox95.Text = CSng(nbar(1, 19))
+                    TextBox95.Text = nbar(1, 19)
                 Else
                     nel = 18
                     TextBox95.Text = "-1"
@@ -231,7 +231,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 21) > 0 Then
-                    TextBox100.Text = CSng(nbar(1, 20))
+                    TextBox100.Text = nbar(1, 20)
                 Else
                     nel = 19
                     TextBox100.Text = "-1"
@@ -293,7 +293,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 22) > 0 Then
-                    TextBox105.Text = CSng(nbar(1, 21))
+                    TextBox105.Text = nbar(1, 21)
                 Else
                     nel = 20
                     TextBox105.Text = "-1"
@@ -355,7 +355,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 23) > 0 Then
-                    TextBox110.Text = CSng(nbar(1, 22))
+                    TextBox110.Text = nbar(1, 22)
                 Else
                     nel = 21
                     TextBox110.Text = "-1"
@@ -417,7 +417,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 24) > 0 Then
-                    TextBox115.Text = CSng(nbar(1, 23))
+                    TextBox115.Text = nbar(1, 23)
                 Else
                     nel = 22
                     TextBox115.Text = "-1"
@@ -479,7 +479,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 25) > 0 Then
-                    TextBox120.Text = CSng(nbar(1, 24))
+                    TextBox120.Text = nbar(1, 24)
                 Else
                     nel = 23
                     TextBox120.Text = "-1"
@@ -541,7 +541,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 26) > 0 Then
-                    TextBox125.Text = CSng(nbar(1, 25))
+                    TextBox125.Text = nbar(1, 25)
                 Else
                     nel = 24
                     TextBox125.Text = "-1"
@@ -603,7 +603,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else
                 If nbar(1, 27) > 0 Then
-                    TextBox130.Text = CSng(nbar(1, 26))
+                    TextBox130.Text = nbar(1, 26)
                 Else
                     nel = 25
                     TextBox130.Text = "-1"
@@ -667,7 +667,7 @@ Partial Public Class Form3
                 ' Clearing reads nbar(1, 28), so nbar must have a column 28 or this line throws
                 ' IndexOutOfRangeException.
                 If nbar(1, 28) > 0 Then
-                    TextBox135.Text = CSng(nbar(1, 27))
+                    TextBox135.Text = nbar(1, 27)
                 Else
                     nel = 26
                     TextBox135.Text = "-1"

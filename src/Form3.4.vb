@@ -70,7 +70,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 29) > 0 Then
-                TextBox140.Text = CSng(nbar(1, 28))
+                TextBox140.Text = nbar(1, 28)
             Else
                 ' This removes the last bar, so the count falls back to the previous one. With
                 ' bars up to 28 defined, clearing this box gives nel = 27.
@@ -136,7 +136,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 30) > 0 Then
-                TextBox145.Text = CSng(nbar(1, 29))
+                TextBox145.Text = nbar(1, 29)
             Else
                 nel = 28
                 TextBox145.Text = -1
@@ -193,7 +193,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 31) > 0 Then
-                TextBox150.Text = CSng(nbar(1, 30))
+                TextBox150.Text = nbar(1, 30)
             Else
                 nel = 29
                 TextBox150.Text = -1
@@ -250,7 +250,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 32) > 0 Then
-                TextBox155.Text = CSng(nbar(1, 31))
+                TextBox155.Text = nbar(1, 31)
             Else
                 nel = 30
                 TextBox155.Text = -1
@@ -307,7 +307,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 33) > 0 Then
-                TextBox160.Text = CSng(nbar(1, 32))
+                TextBox160.Text = nbar(1, 32)
             Else
                 nel = 31
                 TextBox160.Text = -1
@@ -364,7 +364,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 34) > 0 Then
-                TextBox165.Text = CSng(nbar(1, 33))
+                TextBox165.Text = nbar(1, 33)
             Else
                 nel = 32
                 TextBox165.Text = -1
@@ -421,7 +421,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 35) > 0 Then
-                TextBox170.Text = CSng(nbar(1, 34))
+                TextBox170.Text = nbar(1, 34)
             Else
                 nel = 33
                 TextBox170.Text = -1
@@ -478,7 +478,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 36) > 0 Then
-                TextBox175.Text = CSng(nbar(1, 35))
+                TextBox175.Text = nbar(1, 35)
             Else
                 nel = 34
                 TextBox175.Text = -1
@@ -535,7 +535,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 37) > 0 Then
-                TextBox180.Text = CSng(nbar(1, 36))
+                TextBox180.Text = nbar(1, 36)
             Else
                 nel = 35
                 TextBox180.Text = -1
@@ -592,7 +592,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
 
             ElseIf nbar(1, 38) > 0 Then
-                TextBox185.Text = CSng(nbar(1, 37))
+                TextBox185.Text = nbar(1, 37)
             Else
                 nel = 36
                 TextBox185.Text = -1

@@ -34,9 +34,9 @@ Partial Public Class Form3
                 ' exists, the stored start node is written back into the box, which keeps the
                 ' defined members contiguous.
                 If nbar(1, 39) > 0 Then
-                    ' Restores the previous start node, converted to Single for display. Removal
+                    ' Restores the previous start node for display. Removal
                     ' is refused here because member 39 still depends on member 38 being defined.
-                    Me.TextBox190.Text = CSng(nbar(1, 38))
+                    Me.TextBox190.Text = nbar(1, 38)
                 Else
                     ' This runs only when member 38 is the last defined member, so the count is
                     ' set to 37 directly instead of being recounted. For example, with members 1
@@ -103,7 +103,7 @@ Partial Public Class Form3
                 If nbar(1, 40) > 0 Then
                     ' Removal of member 39 is refused while member 40 is defined; the old start
                     ' node is put back.
-                    Me.TextBox195.Text = CSng(nbar(1, 39))
+                    Me.TextBox195.Text = nbar(1, 39)
                 Else
                     ' Member 39 was the last defined member, so the count drops to 38.
                     nel = 38
@@ -150,7 +150,7 @@ Partial Public Class Form3
                 Me.TextBox256.Text = nel
             Else
                 If nbar(1, 41) > 0 Then
-                    Me.TextBox200.Text = CSng(nbar(1, 40))
+                    Me.TextBox200.Text = nbar(1, 40)
                 Else
                     nel = 39
                     Me.TextBox200.Text = "-1"
@@ -194,7 +194,7 @@ Partial Public Class Form3
                 Me.TextBox256.Text = nel
             Else
                 If nbar(1, 42) > 0 Then
-                    Me.TextBox205.Text = CSng(nbar(1, 41))
+                    Me.TextBox205.Text = nbar(1, 41)
                 Else
                     nel = 40
                     Me.TextBox205.Text = "-1"
@@ -237,7 +237,7 @@ Partial Public Class Form3
                 Me.TextBox256.Text = nel
             Else
                 If nbar(1, 43) > 0 Then
-                    Me.TextBox210.Text = CSng(nbar(1, 42))
+                    Me.TextBox210.Text = nbar(1, 42)
                 Else
                     nel = 41
                     Me.TextBox210.Text = "-1"
@@ -280,7 +280,7 @@ Partial Public Class Form3
                 Me.TextBox256.Text = nel
             Else
                 If nbar(1, 44) > 0 Then
-                    Me.TextBox215.Text = CSng(nbar(1, 43))
+                    Me.TextBox215.Text = nbar(1, 43)
                 Else
                     nel = 42
                     Me.TextBox215.Text = "-1"
@@ -324,7 +324,7 @@ Partial Public Class Form3
                 Me.TextBox256.Text = nel
             Else
                 If nbar(1, 45) > 0 Then
-                    Me.TextBox220.Text = CSng(nbar(1, 44))
+                    Me.TextBox220.Text = nbar(1, 44)
                 Else
                     nel = 43
                     Me.TextBox220.Text = "-1"
@@ -368,7 +368,7 @@ Partial Public Class Form3
                 Me.TextBox256.Text = nel
             Else
                 If nbar(1, 46) > 0 Then
-                    Me.TextBox225.Text = CSng(nbar(1, 45))
+                    Me.TextBox225.Text = nbar(1, 45)
                 Else
                     nel = 44
                     Me.TextBox225.Text = "-1"
@@ -411,7 +411,7 @@ Partial Public Class Form3
                 Me.TextBox256.Text = nel
             Else
                 If nbar(1, 47) > 0 Then
-                    Me.TextBox230.Text = CSng(nbar(1, 46))
+                    Me.TextBox230.Text = nbar(1, 46)
                 Else
                     nel = 45
                     Me.TextBox230.Text = "-1"
@@ -454,7 +454,7 @@ Partial Public Class Form3
                 Me.TextBox256.Text = nel
             Else
                 If nbar(1, 48) > 0 Then
-                    Me.TextBox235.Text = CSng(nbar(1, 47))
+                    Me.TextBox235.Text = nbar(1, 47)
                 Else
                     nel = 46
                     Me.TextBox235.Text = "-1"
@@ -503,7 +503,7 @@ Partial Public Class Form3
                 ' removed only while member 49 is undefined, which keeps the no-gap rule across
                 ' the boundary of this form.
                 If nbar(1, 49) > 0 Then
-                    Me.TextBox240.Text = CSng(nbar(1, 48))
+                    Me.TextBox240.Text = nbar(1, 48)
                 Else
                     nel = 47
                     Me.TextBox240.Text = "-1"

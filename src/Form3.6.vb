@@ -1,8 +1,6 @@
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
     ''' <summary>
     ''' Row 48 end node. It is editable only while bar 48 has a positive start node. Otherwise the
     ''' stored value is written back, which undoes the keystroke. That write raises TextChanged
@@ -14,7 +12,7 @@ Partial Public Class Form3
             nodewarning(nbar(2, 48), TextBox239, "0")
 
         Else 'no more bars to the left
-            TextBox239.Text = (nbar(2, 48))
+            TextBox239.Text = nbar(2, 48)
         End If
     End Sub
 
@@ -26,7 +24,7 @@ Partial Public Class Form3
         If nbar(1, 48) > 0 Then
             Re(48) = Val(TextBox238.Text)
         Else
-            TextBox238.Text = (Re(48))
+            TextBox238.Text = Re(48)
         End If
     End Sub
 
@@ -34,7 +32,7 @@ Partial Public Class Form3
         If nbar(1, 48) > 0 Then
             Area(48) = Val(TextBox237.Text)
         Else
-            TextBox237.Text = (Area(48))
+            TextBox237.Text = Area(48)
         End If
     End Sub
 
@@ -42,7 +40,7 @@ Partial Public Class Form3
         If nbar(1, 48) > 0 Then
             SecI(48) = Val(TextBox236.Text)
         Else
-            TextBox236.Text = (SecI(48))
+            TextBox236.Text = SecI(48)
         End If
     End Sub
 
@@ -66,7 +64,7 @@ Partial Public Class Form3
                 ' node is restored. That write re-enters this handler through the positive branch
                 ' and stores the same node again.
                 If nbar(1, 50) > 0 Then
-                    TextBox245.Text = CSng(nbar(1, 49)) 'no changes allowed
+                    TextBox245.Text = nbar(1, 49) 'no changes allowed
                 Else 'no more bars
                     ' Row 49 becomes the end of the list, and nel counts bars 1 to 48.
                     nel = 48
@@ -89,7 +87,7 @@ Partial Public Class Form3
             nbar(2, 49) = Val(TextBox244.Text)
             nodewarning(nbar(2, 49), TextBox244, "0")
         Else
-            TextBox244.Text = (nbar(2, 49))
+            TextBox244.Text = nbar(2, 49)
         End If
     End Sub
 
@@ -97,7 +95,7 @@ Partial Public Class Form3
         If nbar(1, 49) > 0 Then
             Re(49) = Val(TextBox243.Text)
         Else
-            TextBox243.Text = (Re(49))
+            TextBox243.Text = Re(49)
         End If
     End Sub
 
@@ -105,7 +103,7 @@ Partial Public Class Form3
         If nbar(1, 49) > 0 Then
             Area(49) = Val(TextBox242.Text)
         Else
-            TextBox242.Text = (Area(49))
+            TextBox242.Text = Area(49)
         End If
     End Sub
 
@@ -113,7 +111,7 @@ Partial Public Class Form3
         If nbar(1, 49) > 0 Then
             SecI(49) = Val(TextBox241.Text)
         Else
-            TextBox241.Text = (SecI(49)) 'no changes allowed
+            TextBox241.Text = SecI(49) 'no changes allowed
         End If
     End Sub
 
@@ -126,7 +124,7 @@ Partial Public Class Form3
                 TextBox256.Text = nel
             Else 'click on node 0 (no node)
                 If nbar(1, 51) > 0 Then
-                    TextBox250.Text = CSng(nbar(1, 50)) 'no changes allowed
+                    TextBox250.Text = nbar(1, 50) 'no changes allowed
                 Else 'no more bars
                     nel = 49
                     TextBox250.Text = "-1"
@@ -144,7 +142,7 @@ Partial Public Class Form3
             nbar(2, 50) = Val(TextBox249.Text)
             nodewarning(nbar(2, 50), TextBox249, "0")
         Else
-            TextBox249.Text = (nbar(2, 50))
+            TextBox249.Text = nbar(2, 50)
         End If
     End Sub
 
@@ -152,7 +150,7 @@ Partial Public Class Form3
         If nbar(1, 50) > 0 Then
             Re(50) = Val(TextBox248.Text)
         Else
-            TextBox248.Text = (Re(50))
+            TextBox248.Text = Re(50)
         End If
     End Sub
 
@@ -160,7 +158,7 @@ Partial Public Class Form3
         If nbar(1, 50) > 0 Then
             Area(50) = Val(TextBox247.Text)
         Else
-            TextBox247.Text = (Area(50))
+            TextBox247.Text = Area(50)
         End If
     End Sub
 
@@ -168,7 +166,7 @@ Partial Public Class Form3
         If nbar(1, 50) > 0 Then
             SecI(50) = Val(TextBox246.Text)
         Else
-            TextBox246.Text = (SecI(50)) 'no changes allowed
+            TextBox246.Text = SecI(50) 'no changes allowed
         End If
     End Sub
 
@@ -201,7 +199,7 @@ Partial Public Class Form3
             nbar(2, 51) = Val(TextBox254.Text)
             nodewarning(nbar(2, 51), TextBox254, "0")
         Else
-            TextBox254.Text = (nbar(2, 51))
+            TextBox254.Text = nbar(2, 51)
         End If
     End Sub
 
@@ -209,7 +207,7 @@ Partial Public Class Form3
         If nbar(1, 51) > 0 Then
             Re(51) = Val(TextBox253.Text)
         Else
-            TextBox253.Text = (Re(51))
+            TextBox253.Text = Re(51)
         End If
     End Sub
 
@@ -217,7 +215,7 @@ Partial Public Class Form3
         If nbar(1, 51) > 0 Then
             Area(51) = Val(TextBox252.Text)
         Else
-            TextBox252.Text = (Area(51))
+            TextBox252.Text = Area(51)
         End If
     End Sub
 
@@ -225,10 +223,8 @@ Partial Public Class Form3
         If nbar(1, 51) > 0 Then
             SecI(51) = Val(TextBox251.Text)
         Else
-            TextBox251.Text = (SecI(51))
+            TextBox251.Text = SecI(51)
         End If
     End Sub
-
-#End Region
 
 End Class

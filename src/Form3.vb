@@ -92,7 +92,7 @@ Partial Public Class Form3
                 ' TextBox256 mirrors nel after every change to it.
                 TextBox256.Text = nel
             ElseIf nbar(1, 3) > 0 Then
-                TextBox10.Text = CSng(nbar(1, 2))
+                TextBox10.Text = nbar(1, 2)
             Else
                 nel = 1
                 ' Setting Text here raises TextChanged again. The second pass lands in this branch
@@ -155,7 +155,7 @@ Partial Public Class Form3
                 If nel < 3 Then nel = 3
                 TextBox256.Text = nel
             ElseIf nbar(1, 4) > 0 Then
-                TextBox15.Text = CSng(nbar(1, 3))
+                TextBox15.Text = nbar(1, 3)
             Else
                 nel = 2
                 TextBox15.Text = "-1"
@@ -213,7 +213,7 @@ Partial Public Class Form3
                 If nel < 4 Then nel = 4
                 TextBox256.Text = nel
             ElseIf nbar(1, 5) > 0 Then
-                TextBox20.Text = CSng(nbar(1, 4))
+                TextBox20.Text = nbar(1, 4)
             Else
                 nel = 3
                 TextBox20.Text = "-1"
@@ -270,7 +270,7 @@ Partial Public Class Form3
                 If nel < 5 Then nel = 5
                 TextBox256.Text = nel
             ElseIf nbar(1, 6) > 0 Then
-                TextBox25.Text = CSng(nbar(1, 5))
+                TextBox25.Text = nbar(1, 5)
             Else
                 nel = 4
                 TextBox25.Text = "-1"
@@ -328,7 +328,7 @@ Partial Public Class Form3
                 If nel < 6 Then nel = 6
                 TextBox256.Text = nel
             ElseIf nbar(1, 7) > 0 Then
-                TextBox30.Text = CSng(nbar(1, 6))
+                TextBox30.Text = nbar(1, 6)
             Else
                 nel = 5
                 TextBox30.Text = "-1"
