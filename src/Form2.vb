@@ -57,18 +57,14 @@ Public Class Form2
     End Sub
     'For displaced sahpe, applied and reaction forces
     Private Function xc(ByVal xx As Double) As Single 'modification of x coordinate
-        Dim a As Single
         ' Puts the middle of the node bounding box at the picture centre. For example, with
         ' xmin=0, xmax=10 and ratio=46, x=10 maps to (10-5)*46+260 = 490. Both pictures share
         ' PictureBox1's size, since all three are 520x360.
-        a = CSng((xx - (xmax + xmin) / 2) * ratio) + PictureBox1.Width / 2.0F
-        Return a
+        Return CSng((xx - (xmax + xmin) / 2) * ratio) + PictureBox1.Width / 2.0F
     End Function
     Private Function zc(ByVal zz As Double) As Single 'modification of z coordinate
-        Dim a As Single
         ' Screen y grows downward, so a larger z is drawn lower.
-        a = CSng((zz - (zmax + zmin) / 2) * ratio) + PictureBox1.Height / 2.0F
-        Return a
+        Return CSng((zz - (zmax + zmin) / 2) * ratio) + PictureBox1.Height / 2.0F
     End Function
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         PictureBox1.Visible = True
@@ -256,8 +252,8 @@ Public Class Form2
     Private Sub internalf(ByVal tt() As Double, ByVal title As String, ByVal g As System.Windows.Forms.PaintEventArgs)
         Dim kk As Integer
         Dim mag1, mag2, ww, hh As Double
-        Dim f As Single
-        Dim ff As Single
+        Dim xmid As Single
+        Dim zmid As Single
         xmin = 100000
         xmax = -100000
         zmin = 100000
@@ -302,17 +298,17 @@ Public Class Form2
         Next kk
         For kk = 1 To nel 'displaying internal forces with a factor (mag2)
             ' Each bar starts at the member midpoint, and positive values hang downward.
-            f = xc((x(1, nbar(1, kk)) + x(1, nbar(2, kk))) / 2)
-            ff = zc((x(2, nbar(1, kk)) + x(2, nbar(2, kk))) / 2)
+            xmid = xc((x(1, nbar(1, kk)) + x(1, nbar(2, kk))) / 2)
+            zmid = zc((x(2, nbar(1, kk)) + x(2, nbar(2, kk))) / 2)
             ' The colour always follows Tension and buckle, even when tt holds stresses.
             If Tension(kk) > 0 Then 'tension member
-                g.Graphics.DrawLine(bluePen, f, ff, f, ff + CType(mag2 * tt(kk), Single))
+                g.Graphics.DrawLine(bluePen, xmid, zmid, xmid, zmid + CType(mag2 * tt(kk), Single))
             ElseIf buckle(kk) = 0 Then 'compression, but not buckled
-                g.Graphics.DrawLine(blackPen, f, ff, f, ff + CType(mag2 * tt(kk), Single))
+                g.Graphics.DrawLine(blackPen, xmid, zmid, xmid, zmid + CType(mag2 * tt(kk), Single))
             Else 'compression member and buckled
-                g.Graphics.DrawLine(redPen, f, ff, f, ff + CType(mag2 * tt(kk), Single))
+                g.Graphics.DrawLine(redPen, xmid, zmid, xmid, zmid + CType(mag2 * tt(kk), Single))
             End If
-            g.Graphics.DrawString("#" & kk, aFont, Brushes.Black, f, ff + CType(mag2 * tt(kk), Single))
+            g.Graphics.DrawString("#" & kk, aFont, Brushes.Black, xmid, zmid + CType(mag2 * tt(kk), Single))
         Next kk
     End Sub
 End Class
