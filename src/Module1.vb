@@ -57,7 +57,6 @@ Module Module1
         Dim i As Integer, j As Integer, ii As Integer, jj As Integer, k As Integer, kk As Integer, kkk As Integer
         Dim a As Single
         Dim x1(2), x2(2) As Double
-        Dim xx(2), yy(2) As Double
         Dim sl(4, 4) As Double
         nn = 2 * node
         ' Both matrices must be cleared first, because assembly below only adds into s.
